@@ -27,7 +27,7 @@ Partial Class Form3
         Me.Tipos_de_Madeira_NBR_7190DataSet = New Madeira.Tipos_de_Madeira_NBR_7190DataSet()
         Me.TiposdeMadeiraNBR7190DataSetBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.Tipos_de_Madeira_NBR_7190DataSet1 = New Madeira.Tipos_de_Madeira_NBR_7190DataSet1()
+        Me.Tipos_de_Madeira_NBR_7190DataSet1 = New Madeira.Tipos_de_Madeira_NBR_7190DataSet()
         Me.DicotiledôneasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DicotiledôneasTableAdapter = New Madeira.Tipos_de_Madeira_NBR_7190DataSet1TableAdapters.DicotiledôneasTableAdapter()
         Me.NomeComumDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -61,6 +61,7 @@ Partial Class Form3
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NomeComumDataGridViewTextBoxColumn, Me.NomeCientificoDataGridViewTextBoxColumn, Me.PesoEspecificoAparenteDataGridViewTextBoxColumn, Me.Fc0DataGridViewTextBoxColumn, Me.Ft0DataGridViewTextBoxColumn, Me.Ft90DataGridViewTextBoxColumn, Me.FvDataGridViewTextBoxColumn, Me.Ec0DataGridViewTextBoxColumn})
@@ -196,7 +197,7 @@ Partial Class Form3
     Friend WithEvents TiposdeMadeiraNBR7190DataSetBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Tipos_de_Madeira_NBR_7190DataSet As Madeira.Tipos_de_Madeira_NBR_7190DataSet
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Tipos_de_Madeira_NBR_7190DataSet1 As Madeira.Tipos_de_Madeira_NBR_7190DataSet1
+    Friend WithEvents Tipos_de_Madeira_NBR_7190DataSet1 As Madeira.Tipos_de_Madeira_NBR_7190DataSet
     Friend WithEvents DicotiledôneasBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DicotiledôneasTableAdapter As Madeira.Tipos_de_Madeira_NBR_7190DataSet1TableAdapters.DicotiledôneasTableAdapter
     Friend WithEvents NomeComumDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
