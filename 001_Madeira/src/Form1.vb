@@ -175,12 +175,19 @@ Public Class Form1
             rmin(i) = Math.Sqrt(Imin(i) / A(i))
             lambda(i) = L(i) / rmin(i)
 
-            Dim linha As Integer
+            ' Area and design strength that the row shows: net area and ft0d in tension, gross
+            ' area and fc0d in compression.
+            Dim tipo As String, area, fd As Double
             If FAB(i) >= 0 Then
+                tipo = "Tração"
+                area = Ali(i)
+                fd = ft0d
                 Tensao(i) = FAB(i) / Ali(i)
                 interacao(i) = Tensao(i) / ft0d
-                linha = Form8.DataGridView3.Rows.Add(i, "Tração", Math.Round(L(i), 3), Math.Round(Ali(i), 3), Math.Round(lambda(i), 3), Math.Round(FAB(i), 3), Math.Round(Tensao(i), 3), Math.Round(ft0d, 3), Math.Round(interacao(i), 3), "-", Math.Round(interacao(i), 3))
             Else
+                tipo = "Compressão"
+                area = A(i)
+                fd = fc0d
                 Tensao(i) = FAB(i) / A(i)
                 FE(i) = Math.PI ^ 2 * Ec0ef * Imin(i) / L(i) ^ 2
                 ea(i) = Math.Max(L(i) / 300, bmin / 30)
@@ -198,10 +205,11 @@ Public Class Form1
                     TMsd(i) = Msd(i) / (bmax * bmin ^ 2 / 6)
                 End If
                 interacao(i) = -Tensao(i) / fc0d + TMsd(i) / fc0d
-                linha = Form8.DataGridView3.Rows.Add(i, "Compressão", Math.Round(L(i), 3), Math.Round(A(i), 3), Math.Round(lambda(i), 3), Math.Round(FAB(i), 3), Math.Round(Tensao(i), 3), Math.Round(fc0d, 3), Math.Round(-Tensao(i) / fc0d, 3), "-", Math.Round(interacao(i), 3))
-                If lambda(i) > 40 Then
-                    Form8.DataGridView3.Rows(linha).Cells(9).Value = Math.Round(TMsd(i) / fc0d, 3)
-                End If
+            End If
+
+            Dim linha As Integer = Form8.DataGridView3.Rows.Add(i, tipo, Math.Round(L(i), 3), Math.Round(area, 3), Math.Round(lambda(i), 3), Math.Round(FAB(i), 3), Math.Round(Tensao(i), 3), Math.Round(fd, 3), Math.Round(Math.Abs(Tensao(i)) / fd, 3), "-", Math.Round(interacao(i), 3))
+            If FAB(i) < 0 And lambda(i) > 40 Then
+                Form8.DataGridView3.Rows(linha).Cells(9).Value = Math.Round(TMsd(i) / fc0d, 3)
             End If
 
             ' Lambda above 140 fails whatever the ratio, as in Form8's details.

@@ -29,6 +29,13 @@ Public Class AnaliseTests
         barras.Rows.Add(1, 2, 12, 12, 24)
         barras.Rows.Add(1, 3, b, b, 0)
         barras.Rows.Add(2, 3, b, b, 0)
+        Recalcular(acao)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks "Calcular" on what Form1 holds, acts on Form8 and closes it.
+    ''' </summary>
+    Private Sub Recalcular(Optional ByVal acao As Action = Nothing)
         AoAbrir(Sub() Forms.Form1.ToolStripButton3.PerformClick(),
                 Sub()
                     If acao IsNot Nothing Then acao()
@@ -116,13 +123,13 @@ Public Class AnaliseTests
     Public Sub DisabledCategoryTakesSecondCategoryKmod3()
         Calcular(12)
         Forms.Form1.ComboBox3.Text = "Primeira Categoria"
-        AoAbrir(Sub() Forms.Form1.ToolStripButton3.PerformClick(), Sub() Forms.Form8.Close())
+        Recalcular()
         Assert.Equal(0.6, Kmod, 9)
         Forms.Form1.ComboBox3.Enabled = False
-        AoAbrir(Sub() Forms.Form1.ToolStripButton3.PerformClick(), Sub() Forms.Form8.Close())
+        Recalcular()
         Assert.Equal(0.8, Kmod3)
         Assert.Equal(Kmod048, Kmod, 9)
-        Assert.Equal(Kmod048 * 40 / 1.4 / 10, fc0d, 9)
+        Assert.Equal(fc0dC40, fc0d, 9)
     End Sub
 
     <Theory>
@@ -135,7 +142,7 @@ Public Class AnaliseTests
         Calcular(12)
         Forms.Form1.ComboBox1.Text = duracao
         Forms.Form1.ComboBox2.Text = umidade
-        AoAbrir(Sub() Forms.Form1.ToolStripButton3.PerformClick(), Sub() Forms.Form8.Close())
+        Recalcular()
         Assert.Equal({k1, k2, phi}, {Kmod1, Kmod2, fluencia})
     End Sub
 
