@@ -64,6 +64,9 @@ Public Class Form1
         ft0d = Kmod * ft0k / 1.8 / 10
         Ec0ef = Kmod * Ec0m / 10
 
+        ' The toolbar leaves the focus in the grid, so a value still being typed is committed first.
+        DataGridView1.EndEdit()
+        DataGridView2.EndEdit()
         ' Node k is on row k and bar i on row i; the last row of each grid is its new row.
         N = DataGridView1.Rows.Count - 1
         B = DataGridView2.Rows.Count - 1

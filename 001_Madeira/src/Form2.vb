@@ -103,10 +103,15 @@ Public Class Form2
 
             Form1.ComboBox3.Enabled = True
 
+        Else
+
+            ' No pair matched: ft0k, which may come from Form3's table, is left as it is too.
+            Me.Close()
+            Exit Sub
+
         End If
 
-        ' Runs on every confirm, e.g. C 30 gives 30 / 0.77 ≈ 38.96; if no pair matched, fc0k keeps
-        ' its earlier value.
+        ' Runs on every confirm that matched a pair, e.g. C 30 gives 30 / 0.77 ≈ 38.96.
         ft0k = fc0k / 0.77
 
         Me.Close()

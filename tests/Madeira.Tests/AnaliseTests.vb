@@ -65,6 +65,20 @@ Public Class AnaliseTests
     End Sub
 
     <Fact>
+    Public Sub CalcularTakesTheValueStillBeingTyped()
+        Calcular(12)
+        Dim nos As DataGridView = Forms.Form1.DataGridView1
+        nos.Rows(2).Cells(5).Value = 0
+        Forms.Form1.Show()
+        nos.CurrentCell = nos.Rows(2).Cells(5)
+        nos.BeginEdit(True)
+        nos.EditingControl.Text = "-10"
+        Recalcular()
+        Forms.Form1.Hide()
+        Assert.Equal(20 / 3, FAB(1), 9)
+    End Sub
+
+    <Fact>
     Public Sub TensionBarUsesNetAreaAndFt0d()
         Calcular(12)
         Dim ft0d As Double = Kmod048 * 40 / 0.77 / 1.8 / 10

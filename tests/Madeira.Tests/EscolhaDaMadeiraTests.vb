@@ -56,6 +56,9 @@ Public Class EscolhaDaMadeiraTests
         Assert.Equal({60.0, 8.0, 24500.0, 1000.0}, {fc0k, fv0k, Ec0m, map})
         Assert.Equal(60 / 0.77, ft0k, 9)
         Assert.True(Forms.Form1.ComboBox3.Enabled)
+        ConfirmarEspecie("Jatobá")
+        ConfirmarClasse("Conífera", "C 60")
+        Assert.Equal(157.5 * 0.7, ft0k, 9)
     End Sub
 
     <Fact>
