@@ -29,7 +29,7 @@ Partial Class Form3
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Tipos_de_Madeira_NBR_7190DataSet1 = New Madeira.Tipos_de_Madeira_NBR_7190DataSet()
         Me.DicotiledôneasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DicotiledôneasTableAdapter = New Madeira.Tipos_de_Madeira_NBR_7190DataSet1TableAdapters.DicotiledôneasTableAdapter()
+        Me.DicotiledôneasTableAdapter = New Madeira.Tipos_de_Madeira_NBR_7190DataSetTableAdapters.DicotiledôneasTableAdapter()
         Me.NomeComumDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NomeCientificoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.PesoEspecificoAparenteDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -199,7 +199,7 @@ Partial Class Form3
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents Tipos_de_Madeira_NBR_7190DataSet1 As Madeira.Tipos_de_Madeira_NBR_7190DataSet
     Friend WithEvents DicotiledôneasBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DicotiledôneasTableAdapter As Madeira.Tipos_de_Madeira_NBR_7190DataSet1TableAdapters.DicotiledôneasTableAdapter
+    Friend WithEvents DicotiledôneasTableAdapter As Madeira.Tipos_de_Madeira_NBR_7190DataSetTableAdapters.DicotiledôneasTableAdapter
     Friend WithEvents NomeComumDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NomeCientificoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PesoEspecificoAparenteDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -1,4 +1,4 @@
-Namespace Tipos_de_Madeira_NBR_7190DataSet1TableAdapters
+Namespace Tipos_de_Madeira_NBR_7190DataSetTableAdapters
 
     ''' <summary>
     ''' Fills the species table from "Tipos de Madeira NBR 7190.csv" beside the program, which takes
