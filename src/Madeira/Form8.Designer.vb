@@ -165,7 +165,7 @@ Partial Class Form8
         '
         'Eq_Interação
         '
-        Me.Eq_Interação.HeaderText = "σNd/fd+" & Global.Microsoft.VisualBasic.ChrW(963) & "Md/fd"
+        Me.Eq_Interação.HeaderText = "σNd/fd+σMd/fd"
         Me.Eq_Interação.Name = "Eq_Interação"
         Me.Eq_Interação.ReadOnly = True
         '

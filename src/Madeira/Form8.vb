@@ -65,21 +65,21 @@ Public Class Form8
             ' Tension is checked against ft0d. Compression negates Tensao so the ratio is
             ' positive. For example, Tensao = -0.5 and fc0d = 2 give 0.25.
             If Tensao(i) >= 0 Then
-                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(Tensao(i) / (ft0d), 3)
+                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(Tensao(i) / ft0d, 3)
                 Form9.DataGridView4.Rows(i - 1).Cells(22).Value = "-"
-                interacao(i) = Tensao(i) / (ft0d)
+                interacao(i) = Tensao(i) / ft0d
                 Form9.DataGridView4.Rows(i - 1).Cells(23).Value = Math.Round(interacao(i), 3)
 
             ElseIf Tensao(i) < 0 And lambda(i) <= 40 Then
-                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(-Tensao(i) / (fc0d), 3)
+                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(-Tensao(i) / fc0d, 3)
                 Form9.DataGridView4.Rows(i - 1).Cells(22).Value = "-"
-                interacao(i) = -Tensao(i) / (fc0d)
+                interacao(i) = -Tensao(i) / fc0d
                 Form9.DataGridView4.Rows(i - 1).Cells(23).Value = Math.Round(interacao(i), 3)
 
             ElseIf Tensao(i) < 0 And lambda(i) > 40 And lambda(i) <= 140 Then
-                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(-Tensao(i) / (fc0d), 3)
-                Form9.DataGridView4.Rows(i - 1).Cells(22).Value = Math.Round(TMsd(i) / (fc0d), 3)
-                interacao(i) = -Tensao(i) / (fc0d) + TMsd(i) / (fc0d)
+                Form9.DataGridView4.Rows(i - 1).Cells(21).Value = Math.Round(-Tensao(i) / fc0d, 3)
+                Form9.DataGridView4.Rows(i - 1).Cells(22).Value = Math.Round(TMsd(i) / fc0d, 3)
+                interacao(i) = -Tensao(i) / fc0d + TMsd(i) / fc0d
                 Form9.DataGridView4.Rows(i - 1).Cells(23).Value = Math.Round(interacao(i), 3)
 
             End If
